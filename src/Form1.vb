@@ -1,0 +1,315 @@
+Imports System.IO
+
+''' <summary>
+''' Form that keeps the conversion state in hidden text boxes. TextBox3 and TextBox7 hold the unread
+''' rest of the input for coord and link, TextBox4 and TextBox6 hold the current area's coordinates
+''' and link, TextBox10 shows the output and TextBox11 keeps a hidden copy.
+''' </summary>
+Public Class Form1
+    Sub link()
+        ' The appended "ENDD" gives the slice below an end; an "ENDD" inside the input would cut
+        ' the cell short.
+        TextBox8.Text = TextBox7.Text & "ENDD"
+        Dim yyaaazah As String = TextBox8.Text
+        Dim bo_filter As Integer = yyaaazah.IndexOf("ENDD")
+        Dim bo_top As Integer = yyaaazah.IndexOf("<td nowrap>")
+        Dim bo_start As Integer = bo_top
+        Dim bo_end As Integer = bo_start
+        Dim derLength As Integer = bo_end
+        ' Only a "<td nowrap>" at index 2 or later is processed; when none is left IndexOf gives
+        ' -1 and nothing is added.
+        If derLength > 1 Then
+            Dim LILISbstring As String = yyaaazah.Substring(bo_top, bo_filter - bo_start)
+            TextBox5.Text = LILISbstring
+            Dim bo_nextEND As Integer = yyaaazah.IndexOf("END")
+            ' 8 is less than the 11 characters of "<td nowrap>", so the next search skips this
+            ' cell.
+            Dim bo_chopstart As Integer = bo_top + 8
+            Dim hoe_baslon As String = yyaaazah.Substring(bo_chopstart)
+            TextBox7.Text = hoe_baslon
+
+            'copied
+
+            Dim magayySaab As String = TextBox5.Text
+            Dim bo_secondElb As Integer = magayySaab.IndexOf("<a href=" & Chr(34))
+            Dim bo_linkstopper As Integer = magayySaab.IndexOf("TITLE")
+            ' 16 is the 9 characters of <a href=" plus 7 more, so the 7 characters after the
+            ' opening quote are dropped.
+            Dim bo_chopstart2 As Integer = bo_secondElb + 16
+            ' The link ends two characters before the uppercase "TITLE". With <a href=" at 0 and
+            ' "TITLE" at 40 it spans characters 16 to 37.
+            Dim ibo_BAO As String = magayySaab.Substring(bo_chopstart2, bo_linkstopper - 2 - bo_chopstart2)
+            TextBox6.Text = ibo_BAO
+            ' Each area becomes one line such as "rect 10 20 110 60 [[Page]]".
+            TextBox10.Text = TextBox10.Text + "rect " & TextBox4.Text & " [[" & TextBox6.Text & "]]" & vbNewLine
+            TextBox11.Text = TextBox11.Text + "rect " & TextBox4.Text & " [[" & TextBox6.Text & "]]" & vbNewLine
+        End If
+    End Sub
+    Sub coord()
+        TextBox1.Text = TextBox3.Text & "ENDD" & " END"
+        Dim hayPart As String = TextBox1.Text
+        Dim bo_end As Integer = hayPart.IndexOf("</map>")
+        Dim bo_start As Integer = hayPart.IndexOf("coords")
+        Dim bo_centre As Integer = bo_start
+        Dim derLength As Integer = bo_end - bo_centre
+        If derLength > 1 Then
+            ' The slice reaches 15 characters past the start of "</map>". With "</map>" at 500 it
+            ' needs a length of 515, but "</map>" and the 8 character suffix give only 514, so the
+            ' input needs at least one character after "</map>".
+            Dim LILISbstring As String = hayPart.Substring(bo_start, bo_end + 15 - bo_centre)
+            TextBox2.Text = LILISbstring
+            ' Skipping 8 characters moves past this "coords", so the next call finds the following
+            ' area.
+            Dim hoe_baslon As String = hayPart.Substring(bo_start + 8)
+            'copied
+            Dim sonDur As String = TextBox2.Text
+            Dim bo_secondElb As Integer = sonDur.IndexOf("coords=")
+            Dim bo_linkstopper As Integer = sonDur.IndexOf(Chr(34) & ">")
+            ' 8 is the length of coords=" so the value starts right after the opening quote and
+            ' ends at the first quote followed by ">".
+            Dim bo_chopstart2 As Integer = bo_secondElb + 8
+            Dim ibolinkstring As String = sonDur.Substring(bo_chopstart2, bo_linkstopper - bo_chopstart2)
+            TextBox3.Text = hoe_baslon
+            ' The return value is dropped. The conversion works only because strText is ByRef and
+            ' rewrites ibolinkstring, so "10,20,110,60" becomes "10 20 110 60".
+            Call ReplaceCharacters(ibolinkstring, ",", " ")
+            TextBox4.Text = ibolinkstring
+        End If
+    End Sub
+    ''' <summary>
+    ''' Replaces each single character of strUnwanted with strRepl; an empty strUnwanted leaves the
+    ''' text unchanged.
+    ''' </summary>
+    Function ReplaceCharacters(ByRef strText As String, ByRef strUnwanted As String, ByRef strRepl As String) As String
+        Dim count As Integer
+        For count = 1 To Len(strUnwanted)
+            strText = Replace(strText, Mid(strUnwanted, count, 1), strRepl)
+        Next count
+        ReplaceCharacters = strText
+    End Function
+    Sub insert()
+        TextBox10.SelectionStart = 0
+        TextBox10.SelectionLength = Len(TextBox10.Text)
+        TextBox10.Text = Nothing
+        TextBox9.SelectionStart = 0
+        TextBox9.SelectionLength = Len(TextBox9.Text)
+        TextBox3.Paste()
+        TextBox9.Paste()
+        TextBox7.Paste()
+    End Sub
+    ''' <summary>
+    ''' Each input goes to three boxes: TextBox9 for display, TextBox3 used up by coord and TextBox7
+    ''' used up by link.
+    ''' </summary>
+    Sub openfile()
+        Dim FD As New OpenFileDialog
+        FD.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
+        FD.Filter = "HTML Files (*.html)|*.html|All Files (*.*)|*.*"
+        If FD.ShowDialog(Me) = DialogResult.OK Then
+            Dim FC As String = FD.FileName
+            TextBox9.Text = File.ReadAllText(FC)
+            TextBox3.Text = File.ReadAllText(FC)
+            TextBox7.Text = File.ReadAllText(FC)
+        End If
+    End Sub
+    Sub produce()
+        TextBox10.SelectionStart = 0
+        TextBox10.SelectionLength = Len(TextBox10.Text)
+        Dim ibo_recurr As Integer
+        ' Each pass takes at most one area, so only the first 300 areas are converted.
+        For ibo_recurr = 1 To 300
+            ' coord must run before link, because link writes TextBox4 from this call. The nth
+            ' coords attribute is paired with the nth "<td nowrap>" cell, so both must appear in
+            ' the same order.
+            Call coord()
+            Call link()
+        Next
+    End Sub
+    Sub copy()
+        TextBox10.SelectionStart = 0
+        TextBox10.SelectionLength = Len(TextBox10.Text)
+        TextBox10.Copy()
+    End Sub
+    Sub save()
+        Dim SD As New SaveFileDialog
+        SD.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
+        SD.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
+        If SD.ShowDialog(Me) = DialogResult.OK Then
+            Dim SC As String = SD.FileName
+            File.WriteAllText(SC, TextBox10.Text)
+        End If
+
+    End Sub
+
+    Private Sub RadMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem1.Click
+        Call save()
+    End Sub
+
+    Private Sub RadMenuItem2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem2.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub RadImageButtonElement1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement1.Click
+        Call produce()
+    End Sub
+
+    Private Sub RadImageButtonElement4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call copy()
+    End Sub
+
+    Private Sub RadImageButtonElement2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement2.Click
+        Call insert()
+    End Sub
+
+    Private Sub RadImageButtonElement3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement3.Click
+        Call openfile()
+    End Sub
+
+    Private Sub RadImageButtonElement6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement6.Click
+        Dim address As String = "http://wiki.example/index.php/Main_Page"
+        Process.Start(address)
+    End Sub
+
+    Private Sub RadImageButtonElement7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement7.Click
+        AboutBox1.ShowDialog()
+    End Sub
+
+    Private Sub RadImageButtonElement8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement8.Click
+        Dialog1.Visible = True
+    End Sub
+
+    Private Sub RadImageButtonElement5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement5.Click
+        Call save()
+    End Sub
+
+    Private Sub RadImageButtonElement4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement4.Click
+        Call copy()
+    End Sub
+
+    Private Sub RadMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem3.Click
+        Call openfile()
+    End Sub
+
+    Private Sub RadMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call produce()
+    End Sub
+
+    Private Sub RadImageButtonElement9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement9.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub RadImageButtonElement10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement10.Click
+        Dialog2.ShowDialog()
+    End Sub
+
+    Private Sub RadImageButtonElement11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadImageButtonElement11.Click
+        Dialog2.TextBox1.Text = Nothing
+        Dialog2.TextBox2.Text = Nothing
+        Dialog2.TextBox3.Text = Nothing
+        TextBox9.Text = Nothing
+        TextBox10.Text = Nothing
+        TextBox11.Text = Nothing
+    End Sub
+
+    Private Sub RadMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem5.Click
+        Dialog2.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The region depends on Width and Height, so it is rebuilt on every resize; Form1_Load builds
+    ''' the same shape for the first size.
+    ''' </summary>
+    Private Sub form1_resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+
+
+        Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+
+        ' The point ofd the form
+        Dim bo_lowerpoint As Integer
+        Dim My_fancy_drawing As New System.Drawing.Drawing2D.GraphicsPath
+
+        ' The Code
+        bo_lowerpoint = Me.Height - 30
+        ' The bottom edge sits 30 pixels above the form's bottom, so the lowest 30 pixels are
+        ' clipped.
+        My_fancy_drawing.StartFigure()
+        ' Each arc fits a 20 by 20 box, giving corners of radius 10; GraphicsPath joins each arc
+        ' to the next line within the figure.
+        My_fancy_drawing.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
+        'top left
+
+        My_fancy_drawing.AddLine(40, 0, Me.Width - 40, 0)
+        My_fancy_drawing.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
+        'top right
+
+        My_fancy_drawing.AddLine(Me.Width, 40, Me.Width, bo_lowerpoint - 40)
+        My_fancy_drawing.AddArc(New Rectangle((Me.Width - 20), ((bo_lowerpoint) - 20), 20, 20), 0, 90)
+        'bottom right
+
+        My_fancy_drawing.AddLine(Me.Width - 40, bo_lowerpoint, 40, bo_lowerpoint)
+        My_fancy_drawing.AddArc(New Rectangle(0, (bo_lowerpoint - 20), 20, 20), 90, 90)
+        'bottom left
+
+
+        My_fancy_drawing.CloseFigure()
+
+        Me.Region = New Region(My_fancy_drawing)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+
+        ' The point ofd the form
+        Dim bo_lowerpoint As Integer
+        Dim My_fancy_drawing As New System.Drawing.Drawing2D.GraphicsPath
+
+        ' The Code
+        bo_lowerpoint = Me.Height - 30
+        My_fancy_drawing.StartFigure()
+        My_fancy_drawing.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
+        'top left
+
+        My_fancy_drawing.AddLine(40, 0, Me.Width - 40, 0)
+        My_fancy_drawing.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
+        'top right
+
+        My_fancy_drawing.AddLine(Me.Width, 40, Me.Width, bo_lowerpoint - 40)
+        My_fancy_drawing.AddArc(New Rectangle((Me.Width - 20), ((bo_lowerpoint) - 20), 20, 20), 0, 90)
+        'bottom right
+
+        My_fancy_drawing.AddLine(Me.Width - 40, bo_lowerpoint, 40, bo_lowerpoint)
+        My_fancy_drawing.AddArc(New Rectangle(0, (bo_lowerpoint - 20), 20, 20), 90, 90)
+        'bottom left
+
+
+        My_fancy_drawing.CloseFigure()
+
+        Me.Region = New Region(My_fancy_drawing)
+    End Sub
+
+    Private Sub Form1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        If e.KeyCode = Keys.F1 Then
+            Dialog1.Visible = True
+        End If
+    End Sub
+
+    Private Sub RadRibbonBar1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RadRibbonBar1.KeyUp
+        If e.KeyCode = Keys.F1 Then
+            Dialog1.Visible = True
+        End If
+    End Sub
+
+    Private Sub TextBox9_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox9.KeyUp
+        If e.KeyCode = Keys.F1 Then
+            Dialog1.Visible = True
+        End If
+    End Sub
+
+    Private Sub TextBox10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox10.KeyUp
+        If e.KeyCode = Keys.F1 Then
+            Dialog1.Visible = True
+        End If
+    End Sub
+
+End Class
