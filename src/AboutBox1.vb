@@ -1,0 +1,16 @@
+''' <summary>The About window: the program's title, version, copyright and company from its assembly.</summary>
+Public NotInheritable Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "About " & My.Application.Info.Title
+        Me.LabelProductName.Text = My.Application.Info.Title
+        Me.LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+        Me.LabelCopyright.Text = My.Application.Info.Copyright
+        Me.LabelCompanyName.Text = My.Application.Info.CompanyName
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class
