@@ -16,9 +16,9 @@ Public Class Form1
         Dim bo_start As Integer = bo_top
         Dim bo_end As Integer = bo_start
         Dim derLength As Integer = bo_end
-        ' Only a "<td nowrap>" at index 2 or later is processed; when none is left IndexOf gives
-        ' -1 and nothing is added.
-        If derLength > 1 Then
+        ' A "<td nowrap>" at any index is processed; when none is left IndexOf gives -1 and
+        ' nothing is added.
+        If derLength > -1 Then
             Dim LILISbstring As String = yyaaazah.Substring(bo_top, bo_filter - bo_start)
             TextBox5.Text = LILISbstring
             Dim bo_nextEND As Integer = yyaaazah.IndexOf("END")
@@ -52,11 +52,10 @@ Public Class Form1
         Dim bo_start As Integer = hayPart.IndexOf("coords")
         Dim bo_centre As Integer = bo_start
         Dim derLength As Integer = bo_end - bo_centre
-        If derLength > 1 Then
-            ' The slice reaches 15 characters past the start of "</map>". With "</map>" at 500 it
-            ' needs a length of 515, but "</map>" and the 8 character suffix give only 514, so the
-            ' input needs at least one character after "</map>".
-            Dim LILISbstring As String = hayPart.Substring(bo_start, bo_end + 15 - bo_centre)
+        If derLength > 1 And bo_start > -1 Then
+            ' The slice reaches 14 characters past the start of "</map>", the end of "</map>" and
+            ' the 8 character suffix, so the input may end right at "</map>".
+            Dim LILISbstring As String = hayPart.Substring(bo_start, bo_end + 14 - bo_centre)
             TextBox2.Text = LILISbstring
             ' Skipping 8 characters moves past this "coords", so the next call finds the following
             ' area.
