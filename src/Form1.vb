@@ -92,6 +92,8 @@ Public Class Form1
         TextBox10.Text = Nothing
         TextBox9.SelectionStart = 0
         TextBox9.SelectionLength = Len(TextBox9.Text)
+        TextBox3.SelectAll()
+        TextBox7.SelectAll()
         TextBox3.Paste()
         TextBox9.Paste()
         TextBox7.Paste()
@@ -208,6 +210,8 @@ Public Class Form1
         TextBox9.Text = Nothing
         TextBox10.Text = Nothing
         TextBox11.Text = Nothing
+        TextBox3.Text = Nothing
+        TextBox7.Text = Nothing
     End Sub
 
     Private Sub RadMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem5.Click
@@ -252,7 +256,10 @@ Public Class Form1
 
         My_fancy_drawing.CloseFigure()
 
+        Dim bo_oldregion As Region = Me.Region
         Me.Region = New Region(My_fancy_drawing)
+        My_fancy_drawing.Dispose()
+        If bo_oldregion IsNot Nothing Then bo_oldregion.Dispose()
 
     End Sub
 

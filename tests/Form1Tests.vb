@@ -92,7 +92,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub PasteCodeThenExtractTakesTheClipboard()
+    Public Sub PasteCodeThenExtractTakesTheClipboardInPlaceOfEarlierInput()
+        Form.TextBox3.Text = Cells
+        Form.TextBox7.Text = Cells
         Clipboard.SetText(Page)
         Click("Paste Code")
         Assert.Equal(Page, Form.TextBox9.Text)
@@ -115,8 +117,10 @@ Public Class Form1Tests
         Form.TextBox9.Text = Page
         Form.TextBox10.Text = Areas(0)
         Form.TextBox11.Text = Areas(0)
+        Form.TextBox3.Text = Page
+        Form.TextBox7.Text = Page
         Click("Start Over")
-        For Each box In {Extractor.TextBox1, Extractor.TextBox2, Extractor.TextBox3, Form.TextBox9, Form.TextBox10, Form.TextBox11}
+        For Each box In {Extractor.TextBox1, Extractor.TextBox2, Extractor.TextBox3, Form.TextBox3, Form.TextBox7, Form.TextBox9, Form.TextBox10, Form.TextBox11}
             Assert.Equal("", box.Text)
         Next
     End Sub
