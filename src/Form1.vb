@@ -10,36 +10,30 @@ Public Class Form1
         ' The appended "ENDD" gives the slice below an end; an "ENDD" inside the input would cut
         ' the cell short.
         TextBox8.Text = TextBox7.Text & "ENDD"
-        Dim yyaaazah As String = TextBox8.Text
-        Dim bo_filter As Integer = yyaaazah.IndexOf("ENDD")
-        Dim bo_top As Integer = yyaaazah.IndexOf("<td nowrap>")
-        Dim bo_start As Integer = bo_top
-        Dim bo_end As Integer = bo_start
-        Dim derLength As Integer = bo_end
+        Dim rest As String = TextBox8.Text
+        Dim restEnd As Integer = rest.IndexOf("ENDD")
+        Dim cellStart As Integer = rest.IndexOf("<td nowrap>")
         ' A "<td nowrap>" at any index is processed; when none is left IndexOf gives -1 and
         ' nothing is added.
-        If derLength > -1 Then
-            Dim LILISbstring As String = yyaaazah.Substring(bo_top, bo_filter - bo_start)
-            TextBox5.Text = LILISbstring
-            Dim bo_nextEND As Integer = yyaaazah.IndexOf("END")
+        If cellStart > -1 Then
+            Dim fromCell As String = rest.Substring(cellStart, restEnd - cellStart)
+            TextBox5.Text = fromCell
             ' 8 is less than the 11 characters of "<td nowrap>", so the next search skips this
             ' cell.
-            Dim bo_chopstart As Integer = bo_top + 8
-            Dim hoe_baslon As String = yyaaazah.Substring(bo_chopstart)
-            TextBox7.Text = hoe_baslon
+            Dim nextSearch As Integer = cellStart + 8
+            Dim unread As String = rest.Substring(nextSearch)
+            TextBox7.Text = unread
 
-            'copied
-
-            Dim magayySaab As String = TextBox5.Text
-            Dim bo_secondElb As Integer = magayySaab.IndexOf("<a href=" & Chr(34))
-            Dim bo_linkstopper As Integer = magayySaab.IndexOf("TITLE")
+            Dim cell As String = TextBox5.Text
+            Dim hrefStart As Integer = cell.IndexOf("<a href=" & Chr(34))
+            Dim titleStart As Integer = cell.IndexOf("TITLE")
             ' 16 is the 9 characters of <a href=" plus 7 more, so the 7 characters after the
             ' opening quote are dropped.
-            Dim bo_chopstart2 As Integer = bo_secondElb + 16
+            Dim pageStart As Integer = hrefStart + 16
             ' The link ends two characters before the uppercase "TITLE". With <a href=" at 0 and
             ' "TITLE" at 40 it spans characters 16 to 37.
-            Dim ibo_BAO As String = magayySaab.Substring(bo_chopstart2, bo_linkstopper - 2 - bo_chopstart2)
-            TextBox6.Text = ibo_BAO
+            Dim page As String = cell.Substring(pageStart, titleStart - 2 - pageStart)
+            TextBox6.Text = page
             ' Each area becomes one line such as "rect 10 20 110 60 [[Page]]".
             TextBox10.Text = TextBox10.Text + "rect " & TextBox4.Text & " [[" & TextBox6.Text & "]]" & vbNewLine
             TextBox11.Text = TextBox11.Text + "rect " & TextBox4.Text & " [[" & TextBox6.Text & "]]" & vbNewLine
