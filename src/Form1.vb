@@ -41,32 +41,30 @@ Public Class Form1
     End Sub
     Sub coord()
         TextBox1.Text = TextBox3.Text & "ENDD" & " END"
-        Dim hayPart As String = TextBox1.Text
-        Dim bo_end As Integer = hayPart.IndexOf("</map>")
-        Dim bo_start As Integer = hayPart.IndexOf("coords")
-        Dim bo_centre As Integer = bo_start
-        Dim derLength As Integer = bo_end - bo_centre
-        If derLength > 1 And bo_start > -1 Then
+        Dim rest As String = TextBox1.Text
+        Dim mapEnd As Integer = rest.IndexOf("</map>")
+        Dim coordsStart As Integer = rest.IndexOf("coords")
+        Dim toMapEnd As Integer = mapEnd - coordsStart
+        If toMapEnd > 1 And coordsStart > -1 Then
             ' The slice reaches 14 characters past the start of "</map>", the end of "</map>" and
             ' the 8 character suffix, so the input may end right at "</map>".
-            Dim LILISbstring As String = hayPart.Substring(bo_start, bo_end + 14 - bo_centre)
-            TextBox2.Text = LILISbstring
+            Dim fromCoords As String = rest.Substring(coordsStart, mapEnd + 14 - coordsStart)
+            TextBox2.Text = fromCoords
             ' Skipping 8 characters moves past this "coords", so the next call finds the following
             ' area.
-            Dim hoe_baslon As String = hayPart.Substring(bo_start + 8)
-            'copied
-            Dim sonDur As String = TextBox2.Text
-            Dim bo_secondElb As Integer = sonDur.IndexOf("coords=")
-            Dim bo_linkstopper As Integer = sonDur.IndexOf(Chr(34) & ">")
+            Dim unread As String = rest.Substring(coordsStart + 8)
+            Dim area As String = TextBox2.Text
+            Dim attributeStart As Integer = area.IndexOf("coords=")
+            Dim valueEnd As Integer = area.IndexOf(Chr(34) & ">")
             ' 8 is the length of coords=" so the value starts right after the opening quote and
             ' ends at the first quote followed by ">".
-            Dim bo_chopstart2 As Integer = bo_secondElb + 8
-            Dim ibolinkstring As String = sonDur.Substring(bo_chopstart2, bo_linkstopper - bo_chopstart2)
-            TextBox3.Text = hoe_baslon
+            Dim valueStart As Integer = attributeStart + 8
+            Dim coordinates As String = area.Substring(valueStart, valueEnd - valueStart)
+            TextBox3.Text = unread
             ' The return value is dropped. The conversion works only because strText is ByRef and
-            ' rewrites ibolinkstring, so "10,20,110,60" becomes "10 20 110 60".
-            Call ReplaceCharacters(ibolinkstring, ",", " ")
-            TextBox4.Text = ibolinkstring
+            ' rewrites coordinates, so "10,20,110,60" becomes "10 20 110 60".
+            Call ReplaceCharacters(coordinates, ",", " ")
+            TextBox4.Text = coordinates
         End If
     End Sub
     ''' <summary>
