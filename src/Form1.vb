@@ -108,9 +108,9 @@ Public Class Form1
     Sub produce()
         TextBox10.SelectionStart = 0
         TextBox10.SelectionLength = Len(TextBox10.Text)
-        Dim ibo_recurr As Integer
+        Dim pass As Integer
         ' Each pass takes at most one area, so only the first 300 areas are converted.
-        For ibo_recurr = 1 To 300
+        For pass = 1 To 300
             ' coord must run before link, because link writes TextBox4 from this call. The nth
             ' coords attribute is paired with the nth "<td nowrap>" cell, so both must appear in
             ' the same order.
@@ -219,71 +219,69 @@ Public Class Form1
 
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
-        ' The point ofd the form
-        Dim bo_lowerpoint As Integer
-        Dim My_fancy_drawing As New System.Drawing.Drawing2D.GraphicsPath
+        ' The bottom edge of the outline
+        Dim bottom As Integer
+        Dim outline As New System.Drawing.Drawing2D.GraphicsPath
 
-        ' The Code
-        bo_lowerpoint = Me.Height - 30
+        bottom = Me.Height - 30
         ' The bottom edge sits 30 pixels above the form's bottom, so the lowest 30 pixels are
         ' clipped.
-        My_fancy_drawing.StartFigure()
+        outline.StartFigure()
         ' Each arc fits a 20 by 20 box, giving corners of radius 10; GraphicsPath joins each arc
         ' to the next line within the figure.
-        My_fancy_drawing.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
+        outline.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
         'top left
 
-        My_fancy_drawing.AddLine(40, 0, Me.Width - 40, 0)
-        My_fancy_drawing.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
+        outline.AddLine(40, 0, Me.Width - 40, 0)
+        outline.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
         'top right
 
-        My_fancy_drawing.AddLine(Me.Width, 40, Me.Width, bo_lowerpoint - 40)
-        My_fancy_drawing.AddArc(New Rectangle((Me.Width - 20), ((bo_lowerpoint) - 20), 20, 20), 0, 90)
+        outline.AddLine(Me.Width, 40, Me.Width, bottom - 40)
+        outline.AddArc(New Rectangle(Me.Width - 20, bottom - 20, 20, 20), 0, 90)
         'bottom right
 
-        My_fancy_drawing.AddLine(Me.Width - 40, bo_lowerpoint, 40, bo_lowerpoint)
-        My_fancy_drawing.AddArc(New Rectangle(0, (bo_lowerpoint - 20), 20, 20), 90, 90)
+        outline.AddLine(Me.Width - 40, bottom, 40, bottom)
+        outline.AddArc(New Rectangle(0, bottom - 20, 20, 20), 90, 90)
         'bottom left
 
 
-        My_fancy_drawing.CloseFigure()
+        outline.CloseFigure()
 
-        Dim bo_oldregion As Region = Me.Region
-        Me.Region = New Region(My_fancy_drawing)
-        My_fancy_drawing.Dispose()
-        If bo_oldregion IsNot Nothing Then bo_oldregion.Dispose()
+        Dim oldRegion As Region = Me.Region
+        Me.Region = New Region(outline)
+        outline.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
 
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
-        ' The point ofd the form
-        Dim bo_lowerpoint As Integer
-        Dim My_fancy_drawing As New System.Drawing.Drawing2D.GraphicsPath
+        ' The bottom edge of the outline
+        Dim bottom As Integer
+        Dim outline As New System.Drawing.Drawing2D.GraphicsPath
 
-        ' The Code
-        bo_lowerpoint = Me.Height - 30
-        My_fancy_drawing.StartFigure()
-        My_fancy_drawing.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
+        bottom = Me.Height - 30
+        outline.StartFigure()
+        outline.AddArc(New Rectangle(0, 0, 20, 20), 180, 90)
         'top left
 
-        My_fancy_drawing.AddLine(40, 0, Me.Width - 40, 0)
-        My_fancy_drawing.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
+        outline.AddLine(40, 0, Me.Width - 40, 0)
+        outline.AddArc(New Rectangle(Me.Width - 20, 0, 20, 20), -90, 90)
         'top right
 
-        My_fancy_drawing.AddLine(Me.Width, 40, Me.Width, bo_lowerpoint - 40)
-        My_fancy_drawing.AddArc(New Rectangle((Me.Width - 20), ((bo_lowerpoint) - 20), 20, 20), 0, 90)
+        outline.AddLine(Me.Width, 40, Me.Width, bottom - 40)
+        outline.AddArc(New Rectangle(Me.Width - 20, bottom - 20, 20, 20), 0, 90)
         'bottom right
 
-        My_fancy_drawing.AddLine(Me.Width - 40, bo_lowerpoint, 40, bo_lowerpoint)
-        My_fancy_drawing.AddArc(New Rectangle(0, (bo_lowerpoint - 20), 20, 20), 90, 90)
+        outline.AddLine(Me.Width - 40, bottom, 40, bottom)
+        outline.AddArc(New Rectangle(0, bottom - 20, 20, 20), 90, 90)
         'bottom left
 
 
-        My_fancy_drawing.CloseFigure()
+        outline.CloseFigure()
 
-        Me.Region = New Region(My_fancy_drawing)
+        Me.Region = New Region(outline)
     End Sub
 
     Private Sub Form1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
